@@ -57,7 +57,7 @@ Partial Class SPCRibbon
         Me.IMRButton = Me.Factory.CreateRibbonButton
         Me.LimitsGroup = Me.Factory.CreateRibbonGroup
         Me.limitsButton = Me.Factory.CreateRibbonButton
-        Me.Button1 = Me.Factory.CreateRibbonButton
+        Me.convertChartButton = Me.Factory.CreateRibbonButton
         Me.OOCGroup = Me.Factory.CreateRibbonGroup
         Me.oocRegButton = Me.Factory.CreateRibbonButton
         Me.suppRulesButton = Me.Factory.CreateRibbonButton
@@ -181,7 +181,7 @@ Partial Class SPCRibbon
         'LimitsGroup
         '
         Me.LimitsGroup.Items.Add(Me.limitsButton)
-        Me.LimitsGroup.Items.Add(Me.Button1)
+        Me.LimitsGroup.Items.Add(Me.convertChartButton)
         Me.LimitsGroup.Label = "Modifications"
         Me.LimitsGroup.Name = "LimitsGroup"
         '
@@ -194,13 +194,13 @@ Partial Class SPCRibbon
         Me.limitsButton.Name = "limitsButton"
         Me.limitsButton.ShowImage = True
         '
-        'Button1
+        'convertChartButton
         '
-        Me.Button1.ControlSize = Microsoft.Office.Core.RibbonControlSize.RibbonControlSizeLarge
-        Me.Button1.Enabled = False
-        Me.Button1.Label = "Convert Chart"
-        Me.Button1.Name = "Button1"
-        Me.Button1.ShowImage = True
+        Me.convertChartButton.ControlSize = Microsoft.Office.Core.RibbonControlSize.RibbonControlSizeLarge
+        Me.convertChartButton.Enabled = False
+        Me.convertChartButton.Label = "Convert Chart"
+        Me.convertChartButton.Name = "convertChartButton"
+        Me.convertChartButton.ShowImage = True
         '
         'OOCGroup
         '
@@ -386,7 +386,7 @@ Partial Class SPCRibbon
     Friend WithEvents IMRButton As Microsoft.Office.Tools.Ribbon.RibbonButton
     Friend WithEvents LimitsGroup As Microsoft.Office.Tools.Ribbon.RibbonGroup
     Friend WithEvents limitsButton As Microsoft.Office.Tools.Ribbon.RibbonButton
-    Friend WithEvents Button1 As Microsoft.Office.Tools.Ribbon.RibbonButton
+    Friend WithEvents convertChartButton As Microsoft.Office.Tools.Ribbon.RibbonButton
     Friend WithEvents OOCGroup As Microsoft.Office.Tools.Ribbon.RibbonGroup
     Friend WithEvents oocRegButton As Microsoft.Office.Tools.Ribbon.RibbonButton
     Friend WithEvents suppRulesButton As Microsoft.Office.Tools.Ribbon.RibbonButton

@@ -137,7 +137,7 @@ Public Class SPCRibbon
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As RibbonControlEventArgs) Handles Button1.Click
+    Private Sub ConvertChartButton_Click(sender As Object, e As RibbonControlEventArgs) Handles convertChartButton.Click
 
     End Sub
 End Class
